@@ -1,0 +1,4 @@
+Public Class GameRace
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class Game_image
+    Inherits System.Windows.Forms.Form
+
+End Class
