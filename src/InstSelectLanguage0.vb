@@ -35,7 +35,7 @@ Public Class InstSelectLanguage0
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles down_game.Click
+    Private Sub down_game_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles down_game.Click
         ' Hide rather than Close, so moving on does not raise this form's exit prompt.
         InstSelectLanguage1.Show()
         Me.Hide()
@@ -56,7 +56,7 @@ Public Class InstSelectLanguage0
     ''' <summary>
     ''' Answering No, or any language other than these three, leaves this button doing nothing.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles game_exit.Click
+    Private Sub game_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles game_exit.Click
         ' This parses as (Text = "English") = True, so it is the same test as the plain
         ' comparison.
         If ManageLanguage.selectlanguage.Text = "English" = True Then
@@ -78,11 +78,11 @@ Public Class InstSelectLanguage0
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start_game.Click
+    Private Sub start_game_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start_game.Click
         GameRace.Show()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settings_game.Click
+    Private Sub settings_game_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles settings_game.Click
         Game_image.Show()
     End Sub
 

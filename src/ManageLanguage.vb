@@ -1,6 +1,6 @@
 Public Class ManageLanguage
 
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles wizardicon.Click
+    Private Sub wizardicon_Click(sender As System.Object, e As System.EventArgs) Handles wizardicon.Click
 
     End Sub
 
