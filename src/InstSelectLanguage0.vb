@@ -4,7 +4,7 @@ Public Class InstSelectLanguage0
 
     Private Sub InstSelectLanguage0_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ShowIcon = True
-        Me.Icon() = My.Resources.insticon
+        Me.Icon = My.Resources.insticon
         Me.Panel1.BackgroundImage = My.Resources.panel1
         Me.Paneldown.BackgroundImage = My.Resources.paneldown
         Me.BackgroundImage = My.Resources.wallpaperapp

@@ -2,7 +2,7 @@ Public Class InstSelectLanguage1
 
     Private Sub InstSelectLanguage1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ShowIcon = True
-        Me.Icon() = My.Resources.insticon
+        Me.Icon = My.Resources.insticon
         If ManageLanguage.selectlanguage.Text = "English" Then
             license.Text = My.Resources.LicenseEng
         End If
