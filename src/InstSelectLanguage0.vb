@@ -42,11 +42,9 @@ Public Class InstSelectLanguage0
     End Sub
 
     Private Sub InstSelectLanguage0_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim result As DialogResult
         ' The closing prompt always uses the English text, whatever language was chosen. Answering
         ' No cancels the close and keeps the window open.
-        result = MessageBox.Show(My.Resources.ExitEng, "Exit", MessageBoxButtons.YesNo)
-        If result = DialogResult.No Then
+        If MessageBox.Show(My.Resources.ExitEng, "Exit", MessageBoxButtons.YesNo) = DialogResult.No Then
             e.Cancel = True
         Else
             Application.ExitThread()
@@ -57,21 +55,19 @@ Public Class InstSelectLanguage0
     ''' Answering No, or any language other than these three, leaves this button doing nothing.
     ''' </summary>
     Private Sub game_exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles game_exit.Click
-        ' This parses as (Text = "English") = True, so it is the same test as the plain
-        ' comparison.
-        If ManageLanguage.selectlanguage.Text = "English" = True Then
+        If ManageLanguage.selectlanguage.Text = "English" Then
             If MessageBox.Show(My.Resources.ExitEng, "Exit Setup?", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                 Application.ExitThread()
             End If
         End If
 
-        If ManageLanguage.selectlanguage.Text = "French" = True Then
+        If ManageLanguage.selectlanguage.Text = "French" Then
             If MessageBox.Show(My.Resources.ExitFrench, "Quitter I'installation?", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                 Application.ExitThread()
             End If
         End If
 
-        If ManageLanguage.selectlanguage.Text = "Español" = True Then
+        If ManageLanguage.selectlanguage.Text = "Español" Then
             If MessageBox.Show(My.Resources.ExitEsp, "¿Salir de la configuración?", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                 Application.ExitThread()
             End If
