@@ -1,5 +1,3 @@
-Imports System.Windows
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class InstSelectLanguage0
     Inherits System.Windows.Forms.Form

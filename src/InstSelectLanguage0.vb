@@ -1,5 +1,3 @@
-Imports System.Windows
-Imports System.Windows.Forms
 Public Class InstSelectLanguage0
 
     Private Sub InstSelectLanguage0_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
